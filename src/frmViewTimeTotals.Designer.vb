@@ -196,6 +196,7 @@ Partial Class frmViewTimeTotals
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
         DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.GradientInactiveCaption
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.Desktop
+        Me.DTimesDataGridView.AllowUserToAddRows = False
         Me.DTimesDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.DTimesDataGridView.AutoGenerateColumns = False
         Me.DTimesDataGridView.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
