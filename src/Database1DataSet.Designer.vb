@@ -29,8 +29,8 @@ Partial Public Class Database1DataSet
             columnID.AutoIncrementSeed = -1
             columnID.AutoIncrementStep = -1
             Me.Columns.Add("DateEnding", GetType(Date))
-            For Each dayColumn As String In New String() {"Day1", "Day2", "Day3", "Day4", "Day5", "Day6", "Day7", "TotalWeek"}
-                Me.Columns.Add(dayColumn, GetType(Decimal))
+            For Each hoursColumn As String In New String() {"Day1", "Day2", "Day3", "Day4", "Day5", "Day6", "Day7", "TotalWeek"}
+                Me.Columns.Add(hoursColumn, GetType(Decimal))
             Next
             Me.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
         End Sub
